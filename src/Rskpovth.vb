@@ -1,0 +1,28 @@
+Imports System.Xml.Serialization
+
+''' <summary>
+''' Both values start as Nothing, and the setters store whatever is given, including Nothing,
+''' without checks.
+''' </summary>
+Public Class Rskpovth
+    Private _label As String
+    Private _category As CategoryCommon
+
+    Public Property label() As String
+        Get
+            Return _label
+        End Get
+        Set(value As String)
+            _label = value
+        End Set
+    End Property
+
+    Public Property category() As CategoryCommon
+        Get
+            Return _category
+        End Get
+        Set(value As CategoryCommon)
+            _category = value
+        End Set
+    End Property
+End Class
